@@ -1,0 +1,127 @@
+Module io_functions
+
+    Friend cross_thread_text As String = Nothing
+
+    ''' <summary>
+    ''' Reads the user-specified file into the TextBox
+    ''' </summary>
+    Public Sub read_file(ByVal path As String)
+        Dim cross_thread As New RichTextBox
+        Dim font_prop As Font
+
+        Dim preferred_font As String = Nothing
+        If IsFontInstalled("Segoe UI") Then
+            preferred_font = "Segoe UI"
+        Else
+            preferred_font = "Arial"
+        End If
+
+        font_prop = New Font(preferred_font, 9.75, FontStyle.Regular)
+        Try
+            cross_thread.Font = font_prop
+            Dim reader As New System.IO.StreamReader(path, get_encoding_option)
+            cross_thread.Text = reader.ReadToEnd
+            reader.Close()
+            ' The RTF carries the chosen font and is handed over through the shared field, not a
+            ' control.
+            cross_thread_text = cross_thread.Rtf
+        Catch ex As Exception
+            frmError.display_error(ex.Message, False)
+        End Try
+        cross_thread.Dispose()
+        font_prop.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Gets the encoding with which to read the file
+    ''' </summary>
+    Private Function get_encoding_option() As System.Text.Encoding
+        If frmSettings.cboEncoding.Text = get_string("Unicode") Then
+            Return System.Text.Encoding.Unicode
+        ElseIf frmSettings.cboEncoding.Text = get_string("ASCII") Then
+            Return System.Text.Encoding.ASCII
+        ElseIf frmSettings.cboEncoding.Text = get_string("UTF-8") Then
+            Return System.Text.Encoding.UTF8
+        Else
+            ' On .NET Framework this is the system ANSI code page.
+            Return System.Text.Encoding.Default
+        End If
+    End Function
+
+    ''' <summary>
+    ''' Checks whether a font is installed
+    ''' </summary>
+    Private Function IsFontInstalled(ByVal fontName As String) As Boolean
+        Using testFont = New Font(fontName, 9.75, FontStyle.Regular)
+            ' A Font built from a missing family falls back to another family, so a name mismatch
+            ' means the font is not installed.
+            Return 0 = String.Compare(fontName, testFont.Name, StringComparison.InvariantCultureIgnoreCase)
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Saves the contents to the file system
+    ''' </summary>
+    Public Sub save_file(ByVal path As String)
+        Dim cross_thread As New RichTextBox
+        Try
+            ' If the stored value is not valid RTF, it is loaded as plain text instead.
+            cross_thread.Rtf = cross_thread_text
+        Catch ex As Exception
+            Try
+                cross_thread.Text = cross_thread_text
+            Catch ex2 As Exception
+                frmError.display_error(ex2.Message, False)
+            End Try
+        End Try
+        Try
+            Dim fsw As New System.IO.StreamWriter(path, False, get_encoding_option)
+            Dim i As Integer = 0
+            For Each line As String In cross_thread.Lines
+                i = i + 1
+                ' VB reads this as (i = Lines.Length) = True, so only the last line is tested.
+                ' Skipping a final empty line stops the trailing newline from adding a blank line:
+                ' "a\nb\n" gives Lines {"a", "b", ""}, and only "a" and "b" are written.
+                If i = cross_thread.Lines.Length = True Then
+                    If line = "" Then
+                        Continue For
+                    End If
+                End If
+                fsw.WriteLine(line)
+            Next
+            fsw.Close()
+        Catch ex3 As Exception
+            Try
+                ' This fallback writes every line in ASCII, keeping any trailing empty line.
+                System.IO.File.WriteAllLines(path, cross_thread.Lines, System.Text.Encoding.ASCII)
+            Catch ex4 As Exception
+                frmError.display_error(ex4.Message, False)
+            End Try
+        End Try
+    End Sub
+    Public Sub load_file_from_path(ByVal path As String)
+        If UI.SaveToolStripMenuItem.Enabled = True Then
+            frmSaveOnClose.ShowDialog()
+        End If
+        If System.IO.File.Exists(path) = True Then
+            Try
+                UI.openfile = path
+                UI.OpenToolStripMenuItem.Enabled = False
+                UI.picLoader.Visible = True
+                If UI.TextBox1.ScrollBars = RichTextBoxScrollBars.None Then
+                    DirectCast(UI.highlighter, Control).ResetText()
+                End If
+                UI.TextBox1.Clear()
+
+                UI.threadReadText.WorkerReportsProgress = False
+                UI.threadReadText.WorkerSupportsCancellation = False
+                ' Throws if the worker is already busy; the Catch reports it.
+                UI.threadReadText.RunWorkerAsync()
+            Catch ex As Exception
+                frmError.display_error(ex.Message, False)
+            End Try
+            ' Runs whenever the file exists, even if starting the load failed.
+            tools_RecentFiles.addToRecentFiles(path)
+        End If
+    End Sub
+End Module
