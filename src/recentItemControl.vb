@@ -14,7 +14,7 @@ Public Class recentItemControl
         file_path = path
 
         'Show icons:
-        Me.BackColor = frmSettings.ui_color
+        Me.BackColor = frmSettings.get_ui_color
 
         ' Extension checks are case-sensitive, so a name like "INDEX.HTML" gets the unknown icon.
         If (title.EndsWith(".html") Or title.EndsWith(".htm")) Then

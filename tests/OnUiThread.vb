@@ -1,0 +1,53 @@
+Imports System.Collections.Concurrent
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs each test as the program runs: on one Windows Forms thread, since Mono's forms post the
+''' read worker's completion to the first such thread. The default form instances are disposed
+''' after each test, so every test starts with new ones.
+''' </summary>
+Module OnUiThread
+    Private ReadOnly jobs As New BlockingCollection(Of Action)
+    Private ui_thread As Thread
+
+    Sub Run(ByVal body As Action)
+        If ui_thread Is Nothing Then
+            ui_thread = New Thread(Sub()
+                                       SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                                       For Each job As Action In jobs.GetConsumingEnumerable()
+                                           job()
+                                       Next
+                                   End Sub)
+            ui_thread.IsBackground = True
+            ui_thread.SetApartmentState(ApartmentState.STA)
+            ui_thread.Start()
+        End If
+        Dim failure As Exception = Nothing
+        Using done As New ManualResetEventSlim()
+            jobs.Add(Sub()
+                         Try
+                             body()
+                         Catch ex As Exception
+                             failure = ex
+                         Finally
+                             For Each form In GetType(MetroTextual.My.MyProject.MyForms).GetProperties()
+                                 form.SetValue(MetroTextual.My.MyProject.Forms, Nothing)
+                             Next
+                             done.Set()
+                         End Try
+                     End Sub)
+            done.Wait()
+        End Using
+        If failure IsNot Nothing Then
+            Throw New Exception(failure.Message, failure)
+        End If
+    End Sub
+
+    Function TempFile(ByVal text As String) As String
+        Dim path As String = IO.Path.GetTempFileName()
+        File.WriteAllText(path, text)
+        Return path
+    End Function
+End Module
