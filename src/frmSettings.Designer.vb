@@ -177,7 +177,7 @@ Partial Class frmSettings
         Me.cboEncoding.FlatStyle = System.Windows.Forms.FlatStyle.System
         Me.cboEncoding.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cboEncoding.FormattingEnabled = True
-        Me.cboEncoding.Items.AddRange(New Object() {"Default", "Unicode ", "UTF-8", "ASCII"})
+        Me.cboEncoding.Items.AddRange(New Object() {"Default", "Unicode", "UTF-8", "ASCII"})
         Me.cboEncoding.Location = New System.Drawing.Point(233, 49)
         Me.cboEncoding.Name = "cboEncoding"
         Me.cboEncoding.Size = New System.Drawing.Size(175, 23)

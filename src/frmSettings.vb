@@ -174,7 +174,7 @@ Public Class frmSettings
         End If
     End Sub
 
-    Private Sub sliderOpacity_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sliderOpacity.Scroll
+    Private Sub sliderOpacity_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles sliderOpacity.Scroll, sliderOpacity.ValueChanged
         ' The slider's value is divided by 10 to give the opacity fraction, so a value of 7 gives
         ' 0.7. The designer starts it at 10, which is fully opaque, and a value of 0 makes the
         ' main window invisible.

@@ -99,6 +99,69 @@ Module io_functions
             End Try
         End Try
     End Sub
+    ''' <summary>
+    ''' The settings file, beside the AutoSave folder
+    ''' </summary>
+    Private Function settings_folder() As String
+        Return Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\CalleMex\MetroTextual\"
+    End Function
+
+    ''' <summary>
+    ''' The choices of frmSettings when the settings file has none, by the names of their lists and
+    ''' slider; the file keeps them under the same names
+    ''' </summary>
+    Private ReadOnly default_settings As New Dictionary(Of String, String) From {
+        {"cboColor", "Sky Blue"}, {"cboWindowLocation", "Windows Default"}, {"cboFormatting", "Default"},
+        {"cboCodeFolding", "Disabled"}, {"cboLanguage", "English"}, {"cboEncoding", "Default"}, {"sliderOpacity", "10"}}
+
+    ''' <summary>
+    ''' Sets each choice of frmSettings from the settings file, so that its handler applies it, and
+    ''' hands the recent files to tools_RecentFiles in their order
+    ''' </summary>
+    Public Sub load_settings()
+        Dim values As New Dictionary(Of String, String)(default_settings)
+        If System.IO.File.Exists(settings_folder() & "settings.ini") Then
+            For Each line As String In System.IO.File.ReadAllLines(settings_folder() & "settings.ini")
+                Dim pair() As String = line.Split(New Char() {"="c}, 2)
+                If pair.Length <> 2 Then
+                    Continue For
+                End If
+                If pair(0) = "RecentFile" Then
+                    tools_RecentFiles.addToRecentFiles(pair(1))
+                Else
+                    values(pair(0)) = pair(1)
+                End If
+            Next
+        End If
+        For Each name As String In default_settings.Keys
+            Dim setting As Control = frmSettings.Controls.Find(name, True)(0)
+            If TypeOf setting Is ComboBox Then
+                DirectCast(setting, ComboBox).SelectedItem = get_string(values(name))
+            Else
+                DirectCast(setting, TrackBar).Value = CInt(values(name))
+            End If
+        Next
+        language = frmSettings.cboLanguage.Text
+    End Sub
+
+    ''' <summary>
+    ''' Writes the choices of frmSettings, then the recent files
+    ''' </summary>
+    Public Sub save_settings()
+        Dim lines As New List(Of String)
+        For Each name As String In default_settings.Keys
+            Dim setting As Control = frmSettings.Controls.Find(name, True)(0)
+            If TypeOf setting Is ComboBox Then
+                lines.Add(name & "=" & setting.Text)
+            Else
+                lines.Add(name & "=" & DirectCast(setting, TrackBar).Value)
+            End If
+        Next
+        lines.Add(tools_RecentFiles.ToString())
+        System.IO.Directory.CreateDirectory(settings_folder())
+        System.IO.File.WriteAllLines(settings_folder() & "settings.ini", lines)
+    End Sub
+
     Public Sub load_file_from_path(ByVal path As String)
         If UI.SaveToolStripMenuItem.Enabled = True Then
             frmSaveOnClose.ShowDialog()

@@ -59,6 +59,11 @@ Public Class FileTests
                            MyProject.Forms.UI.highlighter.Text = "café" & vbLf
                            MyProject.Forms.UI.SaveToolStripMenuItem.PerformClick()
                            Assert.Equal({"café"}, File.ReadAllLines(path))
+
+                           MyProject.Forms.frmSettings.cboEncoding.SelectedItem = "Unicode"
+                           MyProject.Forms.UI.highlighter.Text = "é" & vbLf
+                           MyProject.Forms.UI.SaveToolStripMenuItem.PerformClick()
+                           Assert.Equal(New Byte() {&HFF, &HFE, &HE9, 0, 10, 0}, File.ReadAllBytes(path))
                        End Sub)
     End Sub
 

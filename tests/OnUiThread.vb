@@ -6,11 +6,15 @@ Imports System.Threading
 ''' <summary>
 ''' Runs each test as the program runs: on one Windows Forms thread, since Mono's forms post the
 ''' read worker's completion to the first such thread. The default form instances are disposed
-''' after each test, so every test starts with new ones.
+''' and the program's folder is emptied after each test, so every test starts anew.
 ''' </summary>
 Module OnUiThread
     Private ReadOnly jobs As New BlockingCollection(Of Action)
     Private ui_thread As Thread
+    ''' <summary>
+    ''' The settings and AutoSave folder, emptied after each test
+    ''' </summary>
+    Public ReadOnly app_folder As String = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "/CalleMex/MetroTextual/"
 
     Sub Run(ByVal body As Action)
         If ui_thread Is Nothing Then
@@ -35,6 +39,9 @@ Module OnUiThread
                              For Each form In GetType(MetroTextual.My.MyProject.MyForms).GetProperties()
                                  form.SetValue(MetroTextual.My.MyProject.Forms, Nothing)
                              Next
+                             If Directory.Exists(app_folder) Then
+                                 Directory.Delete(app_folder, True)
+                             End If
                              done.Set()
                          End Try
                      End Sub)
