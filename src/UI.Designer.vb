@@ -68,7 +68,7 @@ Partial Class UI
         Me.pnlTop.Controls.Add(Me.pnlMenu)
         Me.pnlTop.Dock = System.Windows.Forms.DockStyle.Top
         Me.pnlTop.Name = "pnlTop"
-        Me.pnlTop.Size = New System.Drawing.Size(800, 30)
+        Me.pnlTop.Size = New System.Drawing.Size(860, 30)
         '
         'pnlMenu
         '
@@ -76,7 +76,7 @@ Partial Class UI
         Me.pnlMenu.Controls.Add(Me.picNav)
         Me.pnlMenu.Dock = System.Windows.Forms.DockStyle.Left
         Me.pnlMenu.Name = "pnlMenu"
-        Me.pnlMenu.Size = New System.Drawing.Size(230, 30)
+        Me.pnlMenu.Size = New System.Drawing.Size(270, 30)
         '
         'MenuStrip1
         '
@@ -120,13 +120,13 @@ Partial Class UI
         Me.cboSyntax.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboSyntax.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.cboSyntax.Items.AddRange(New Object() {"Plain Text", "Rich Text"})
-        Me.cboSyntax.Location = New System.Drawing.Point(240, 4)
+        Me.cboSyntax.Location = New System.Drawing.Point(280, 4)
         Me.cboSyntax.Name = "cboSyntax"
         Me.cboSyntax.Size = New System.Drawing.Size(121, 23)
         '
         'picLoader
         '
-        Me.picLoader.Location = New System.Drawing.Point(370, 7)
+        Me.picLoader.Location = New System.Drawing.Point(410, 7)
         Me.picLoader.Name = "picLoader"
         Me.picLoader.Size = New System.Drawing.Size(16, 16)
         Me.picLoader.Visible = False
@@ -152,7 +152,7 @@ Partial Class UI
         Me.pnlSidebar.BackColor = System.Drawing.Color.DeepSkyBlue
         Me.pnlSidebar.Dock = System.Windows.Forms.DockStyle.Left
         Me.pnlSidebar.Name = "pnlSidebar"
-        Me.pnlSidebar.Size = New System.Drawing.Size(230, 470)
+        Me.pnlSidebar.Size = New System.Drawing.Size(270, 660)
         Me.pnlSidebar.Visible = False
         '
         'pnlLittleSide
@@ -160,14 +160,14 @@ Partial Class UI
         Me.pnlLittleSide.BackColor = System.Drawing.Color.DeepSkyBlue
         Me.pnlLittleSide.Dock = System.Windows.Forms.DockStyle.Left
         Me.pnlLittleSide.Name = "pnlLittleSide"
-        Me.pnlLittleSide.Size = New System.Drawing.Size(4, 470)
+        Me.pnlLittleSide.Size = New System.Drawing.Size(4, 660)
         '
         'pnlBotton
         '
         Me.pnlBotton.Controls.Add(Me.picBottomCorner)
         Me.pnlBotton.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.pnlBotton.Name = "pnlBotton"
-        Me.pnlBotton.Size = New System.Drawing.Size(800, 12)
+        Me.pnlBotton.Size = New System.Drawing.Size(860, 12)
         '
         'picBottomCorner
         '
@@ -258,7 +258,7 @@ Partial Class UI
         '
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.White
-        Me.ClientSize = New System.Drawing.Size(800, 500)
+        Me.ClientSize = New System.Drawing.Size(860, 690)
         Me.Controls.Add(Me.highlighter)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.pnlHideMarginLeft)

@@ -100,9 +100,9 @@ Module io_functions
         End Try
     End Sub
     ''' <summary>
-    ''' The settings file, beside the AutoSave folder
+    ''' The folder of the settings file and the AutoSave folder
     ''' </summary>
-    Private Function settings_folder() As String
+    Public Function app_data_folder() As String
         Return Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData) & "\CalleMex\MetroTextual\"
     End Function
 
@@ -120,8 +120,8 @@ Module io_functions
     ''' </summary>
     Public Sub load_settings()
         Dim values As New Dictionary(Of String, String)(default_settings)
-        If System.IO.File.Exists(settings_folder() & "settings.ini") Then
-            For Each line As String In System.IO.File.ReadAllLines(settings_folder() & "settings.ini")
+        If System.IO.File.Exists(app_data_folder() & "settings.ini") Then
+            For Each line As String In System.IO.File.ReadAllLines(app_data_folder() & "settings.ini")
                 Dim pair() As String = line.Split(New Char() {"="c}, 2)
                 If pair.Length <> 2 Then
                     Continue For
@@ -158,8 +158,8 @@ Module io_functions
             End If
         Next
         lines.Add(tools_RecentFiles.ToString())
-        System.IO.Directory.CreateDirectory(settings_folder())
-        System.IO.File.WriteAllLines(settings_folder() & "settings.ini", lines)
+        System.IO.Directory.CreateDirectory(app_data_folder())
+        System.IO.File.WriteAllLines(app_data_folder() & "settings.ini", lines)
     End Sub
 
     Public Sub load_file_from_path(ByVal path As String)

@@ -70,14 +70,8 @@ Public Class FileTests
     <Fact>
     Sub Save_to_a_path_that_cannot_be_written_shows_the_error()
         OnUiThread.Run(Sub()
-                           Dim shown As String = Nothing
-                           AddHandler MyProject.Forms.frmError.Shown, Sub()
-                                                                          shown = MyProject.Forms.frmError.lblMessage.Text
-                                                                          MyProject.Forms.frmError.Close()
-                                                                      End Sub
                            cross_thread_text = "text"
-                           save_file("/no/such/folder/file.txt")
-                           Assert.Contains("file.txt", shown)
+                           Assert.Contains("file.txt", ErrorShownBy(Sub() save_file("/no/such/folder/file.txt")))
                        End Sub)
     End Sub
 End Class

@@ -52,6 +52,19 @@ Module OnUiThread
         End If
     End Sub
 
+    ''' <summary>
+    ''' Runs the action and returns the message that frmError showed meanwhile, closing it
+    ''' </summary>
+    Function ErrorShownBy(ByVal action As Action) As String
+        Dim shown As String = Nothing
+        AddHandler MetroTextual.My.MyProject.Forms.frmError.Shown, Sub()
+                                                                        shown = MetroTextual.My.MyProject.Forms.frmError.lblMessage.Text
+                                                                        MetroTextual.My.MyProject.Forms.frmError.Close()
+                                                                    End Sub
+        action()
+        Return shown
+    End Function
+
     Function TempFile(ByVal text As String) As String
         Dim path As String = IO.Path.GetTempFileName()
         File.WriteAllText(path, text)
