@@ -99,6 +99,7 @@ Module io_functions
             End Try
         End Try
     End Sub
+
     ''' <summary>
     ''' The folder of the settings file and the AutoSave folder
     ''' </summary>
