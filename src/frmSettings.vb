@@ -1,7 +1,7 @@
 Imports ScintillaNET
 Public Class frmSettings
     Private Sub frmSettings_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Me.lblVersion.Text = get_string("You're using MetroTextual version " & Application.ProductVersion)
+        Me.lblVersion.Text = get_string("You're using MetroTextual version ") & Application.ProductVersion
     End Sub
 
     Public Function get_ui_color() As Color

@@ -19,9 +19,9 @@ Module io_functions
         font_prop = New Font(preferred_font, 9.75, FontStyle.Regular)
         Try
             cross_thread.Font = font_prop
-            Dim reader As New System.IO.StreamReader(path, get_encoding_option)
-            cross_thread.Text = reader.ReadToEnd
-            reader.Close()
+            Using reader As New System.IO.StreamReader(path, get_encoding_option)
+                cross_thread.Text = reader.ReadToEnd
+            End Using
             ' The RTF carries the chosen font and is handed over through the shared field, not a
             ' control.
             cross_thread_text = cross_thread.Rtf
@@ -75,21 +75,21 @@ Module io_functions
             End Try
         End Try
         Try
-            Dim fsw As New System.IO.StreamWriter(path, False, get_encoding_option)
-            Dim i As Integer = 0
-            For Each line As String In cross_thread.Lines
-                i = i + 1
-                ' VB reads this as (i = Lines.Length) = True, so only the last line is tested.
-                ' Skipping a final empty line stops the trailing newline from adding a blank line:
-                ' "a\nb\n" gives Lines {"a", "b", ""}, and only "a" and "b" are written.
-                If i = cross_thread.Lines.Length = True Then
-                    If line = "" Then
-                        Continue For
+            Using fsw As New System.IO.StreamWriter(path, False, get_encoding_option)
+                Dim i As Integer = 0
+                For Each line As String In cross_thread.Lines
+                    i = i + 1
+                    ' VB reads this as (i = Lines.Length) = True, so only the last line is tested.
+                    ' Skipping a final empty line stops the trailing newline from adding a blank line:
+                    ' "a\nb\n" gives Lines {"a", "b", ""}, and only "a" and "b" are written.
+                    If i = cross_thread.Lines.Length = True Then
+                        If line = "" Then
+                            Continue For
+                        End If
                     End If
-                End If
-                fsw.WriteLine(line)
-            Next
-            fsw.Close()
+                    fsw.WriteLine(line)
+                Next
+            End Using
         Catch ex3 As Exception
             Try
                 ' This fallback writes every line in ASCII, keeping any trailing empty line.
@@ -98,6 +98,7 @@ Module io_functions
                 frmError.display_error(ex4.Message, False)
             End Try
         End Try
+        cross_thread.Dispose()
     End Sub
 
     ''' <summary>

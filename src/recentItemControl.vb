@@ -46,9 +46,9 @@ Public Class recentItemControl
 
         If animate Then
             picIcon.Visible = True
+            Me.Cursor = Cursors.Hand
         Else
             picIcon.Visible = False
-            Me.Cursor = Cursors.Hand
         End If
 
     End Sub

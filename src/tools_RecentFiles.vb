@@ -42,6 +42,9 @@ Public Class tools_RecentFiles
 
     Public Sub render_recent_files()
 
+        For Each old_item As Control In Me.Controls.Cast(Of Control).ToList
+            old_item.Dispose()
+        Next
         Me.Controls.Clear()
 
         'Show only files that exist

@@ -27,12 +27,16 @@ Public Class SidebarTests
                            Assert.Equal({names(6), names(5), names(4), names(3), names(2), names(1)}, Listed())
 
                            Dim oldest As recentItemControl = MyProject.Forms.tools_RecentFiles.Controls.Cast(Of recentItemControl)().Last()
+                           Raise(oldest.lblFile, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 0, 0, 0))
+                           Assert.Equal(Cursors.Hand, oldest.Cursor)
                            Raise(oldest.lblFile, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
                            Assert.Equal(paths(1), MyProject.Forms.UI.openfile)
                            Assert.Equal("file 2" & vbLf, MyProject.Forms.UI.highlighter.Text)
 
                            Raise(MyProject.Forms.tools_RecentFiles.Controls.Cast(Of recentItemControl)().First().picClose, "OnClick", EventArgs.Empty)
                            Assert.Equal({names(1), names(5), names(4), names(3), names(2), names(0)}, Listed())
+                           ' The rebuilt list replaces the old items, which are released.
+                           Assert.True(oldest.IsDisposed)
                        End Sub)
     End Sub
 
