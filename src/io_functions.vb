@@ -79,10 +79,9 @@ Module io_functions
                 Dim i As Integer = 0
                 For Each line As String In cross_thread.Lines
                     i = i + 1
-                    ' VB reads this as (i = Lines.Length) = True, so only the last line is tested.
                     ' Skipping a final empty line stops the trailing newline from adding a blank line:
                     ' "a\nb\n" gives Lines {"a", "b", ""}, and only "a" and "b" are written.
-                    If i = cross_thread.Lines.Length = True Then
+                    If i = cross_thread.Lines.Length Then
                         If line = "" Then
                             Continue For
                         End If
@@ -174,7 +173,7 @@ Module io_functions
                 UI.OpenToolStripMenuItem.Enabled = False
                 UI.picLoader.Visible = True
                 If UI.TextBox1.ScrollBars = RichTextBoxScrollBars.None Then
-                    DirectCast(UI.highlighter, Control).ResetText()
+                    UI.highlighter.ResetText()
                 End If
                 UI.TextBox1.Clear()
 
