@@ -37,7 +37,7 @@ Partial Class UI
         Me.picClose = New System.Windows.Forms.PictureBox()
         Me.pnlSidebar = New System.Windows.Forms.Panel()
         Me.pnlLittleSide = New System.Windows.Forms.Panel()
-        Me.pnlBotton = New System.Windows.Forms.Panel()
+        Me.pnlBottom = New System.Windows.Forms.Panel()
         Me.picBottomCorner = New System.Windows.Forms.PictureBox()
         Me.pnlMargin = New System.Windows.Forms.Panel()
         Me.pnlRightMargin = New System.Windows.Forms.Panel()
@@ -53,7 +53,7 @@ Partial Class UI
         Me.pnlTop.SuspendLayout()
         Me.pnlMenu.SuspendLayout()
         Me.MenuStrip1.SuspendLayout()
-        Me.pnlBotton.SuspendLayout()
+        Me.pnlBottom.SuspendLayout()
         Me.pnlRichTextToolbar.SuspendLayout()
         Me.pnlInnerToolbar.SuspendLayout()
         Me.SuspendLayout()
@@ -162,12 +162,12 @@ Partial Class UI
         Me.pnlLittleSide.Name = "pnlLittleSide"
         Me.pnlLittleSide.Size = New System.Drawing.Size(4, 660)
         '
-        'pnlBotton
+        'pnlBottom
         '
-        Me.pnlBotton.Controls.Add(Me.picBottomCorner)
-        Me.pnlBotton.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.pnlBotton.Name = "pnlBotton"
-        Me.pnlBotton.Size = New System.Drawing.Size(860, 12)
+        Me.pnlBottom.Controls.Add(Me.picBottomCorner)
+        Me.pnlBottom.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.pnlBottom.Name = "pnlBottom"
+        Me.pnlBottom.Size = New System.Drawing.Size(860, 12)
         '
         'picBottomCorner
         '
@@ -267,7 +267,7 @@ Partial Class UI
         Me.Controls.Add(Me.pnlRichTextToolbar)
         Me.Controls.Add(Me.pnlMargin)
         Me.Controls.Add(Me.pnlRightMargin)
-        Me.Controls.Add(Me.pnlBotton)
+        Me.Controls.Add(Me.pnlBottom)
         Me.Controls.Add(Me.pnlLittleSide)
         Me.Controls.Add(Me.pnlSidebar)
         Me.Controls.Add(Me.pnlTop)
@@ -282,7 +282,7 @@ Partial Class UI
         Me.pnlMenu.PerformLayout()
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
-        Me.pnlBotton.ResumeLayout(False)
+        Me.pnlBottom.ResumeLayout(False)
         Me.pnlRichTextToolbar.ResumeLayout(False)
         Me.pnlInnerToolbar.ResumeLayout(False)
         Me.ResumeLayout(False)
@@ -303,7 +303,7 @@ Partial Class UI
     Friend WithEvents picClose As System.Windows.Forms.PictureBox
     Friend WithEvents pnlSidebar As System.Windows.Forms.Panel
     Friend WithEvents pnlLittleSide As System.Windows.Forms.Panel
-    Friend WithEvents pnlBotton As System.Windows.Forms.Panel
+    Friend WithEvents pnlBottom As System.Windows.Forms.Panel
     Friend WithEvents picBottomCorner As System.Windows.Forms.PictureBox
     Friend WithEvents pnlMargin As System.Windows.Forms.Panel
     Friend WithEvents pnlRightMargin As System.Windows.Forms.Panel

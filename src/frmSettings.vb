@@ -73,7 +73,7 @@ Public Class frmSettings
             UI.highlighter.ForeColor = Color.Black
             UI.TextBox1.ForeColor = Color.Black
 
-            Me.set_control_backcolor(clr, UI.pnlMargin, UI.pnlBotton, UI, UI.pnlRightMargin, Me, UI.picBottomCorner, UI.cboSyntax, cboCodeFolding, Me.cboColor, Me.cboEncoding, Me.cboFormatting, Me.cboLanguage, Me.cboWindowLocation, UI.pnlInnerToolbar, UI.pnlRichTextToolbar, UI.pnlMenu, UI.picNav, UI.pnlHideMarginTop, UI.pnlHideMarginLeft, UI.pnlHideMarginBottom, UI.cboFontSize, UI.cboFonts)
+            Me.set_control_backcolor(clr, UI.pnlMargin, UI.pnlBottom, UI, UI.pnlRightMargin, Me, UI.picBottomCorner, UI.cboSyntax, cboCodeFolding, Me.cboColor, Me.cboEncoding, Me.cboFormatting, Me.cboLanguage, Me.cboWindowLocation, UI.pnlInnerToolbar, UI.pnlRichTextToolbar, UI.pnlMenu, UI.picNav, UI.pnlHideMarginTop, UI.pnlHideMarginLeft, UI.pnlHideMarginBottom, UI.cboFontSize, UI.cboFonts)
 
             UI.picNav.Image = My.Resources.forwardWhite
             UI.picClose.Image = My.Resources.closeWhite
@@ -88,7 +88,7 @@ Public Class frmSettings
             Me.change_control_text_color(Color.Black, UI)
             Me.change_control_text_color(Color.White, UI.pnlSidebar)
 
-            Me.set_control_backcolor(Color.White, UI.pnlMargin, UI.pnlBotton, UI, UI.pnlRightMargin, Me, UI.picBottomCorner, UI.cboSyntax, cboCodeFolding, Me.cboColor, Me.cboEncoding, Me.cboFormatting, Me.cboLanguage, Me.cboWindowLocation, UI.pnlInnerToolbar, UI.cboFonts, UI.cboFontSize)
+            Me.set_control_backcolor(Color.White, UI.pnlMargin, UI.pnlBottom, UI, UI.pnlRightMargin, Me, UI.picBottomCorner, UI.cboSyntax, cboCodeFolding, Me.cboColor, Me.cboEncoding, Me.cboFormatting, Me.cboLanguage, Me.cboWindowLocation, UI.pnlInnerToolbar, UI.cboFonts, UI.cboFontSize)
 
             If UI.sidebar_expanded = False Then
                 'The notepad is displayed, code folding is enabled and a portion of the source file is collapsed. This means that the bounds of
