@@ -62,7 +62,7 @@ Public Class recentItemControl
     ''' <summary>
     ''' The close picture is not in this list, so removing an item does not also open it.
     ''' </summary>
-    Private Sub EntryControl_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, lblDate.MouseDown, lblFile.MouseDown, picIcon.MouseDown
+    Private Sub EntryControl_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown, lblDate.MouseDown, lblFile.MouseDown, picIcon.MouseDown
         open_file()
     End Sub
 
